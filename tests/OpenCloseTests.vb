@@ -1,0 +1,60 @@
+Imports System.Drawing
+Imports System.IO
+
+Public Class OpenCloseTests
+    Implements IDisposable
+
+    ReadOnly picture As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
+    ReadOnly form As New Form1()
+
+    Sub New()
+        Using bitmap As New Bitmap(30, 20)
+            bitmap.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        form.Show()
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+        File.Delete(picture)
+    End Sub
+
+    ''' <summary>Chooses the test's picture in the dialog that open raises, or cancels it.</summary>
+    Sub Open(open As Action, Optional accept As Boolean = True)
+        form.OpenFileDialog1.FileName = picture
+        Assert.NotNull(Answer(form, accept, open))
+    End Sub
+
+    Sub AssertShown()
+        Assert.Equal(New Size(30, 20), form.PictureBox1.Image.Size)
+        Assert.Equal(picture, form.FileNameToolStripStatusLabel.Text)
+    End Sub
+
+    Sub AssertCleared()
+        Assert.Null(form.PictureBox1.Image)
+        Assert.Equal("", form.FileNameToolStripStatusLabel.Text)
+    End Sub
+
+    <Fact>
+    Sub ButtonOpensAndCloses()
+        Open(AddressOf form.ImageOpenButton.PerformClick)
+        AssertShown()
+        form.ImageCloseButton.PerformClick()
+        AssertCleared()
+    End Sub
+
+    <Fact>
+    Sub MenuOpensAndCloses()
+        Open(AddressOf form.画像を開くOToolStripMenuItem.PerformClick)
+        AssertShown()
+        form.画像を閉じるCToolStripMenuItem.PerformClick()
+        AssertCleared()
+    End Sub
+
+    <Fact>
+    Sub CancelKeepsPictureAndLabel()
+        Open(AddressOf form.画像を開くOToolStripMenuItem.PerformClick)
+        Open(AddressOf form.ImageOpenButton.PerformClick, accept:=False)
+        AssertShown()
+    End Sub
+End Class
