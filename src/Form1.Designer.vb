@@ -183,6 +183,7 @@ Partial Class Form1
         '
         Me.SplitContainer1.Panel1.AutoScroll = True
         Me.SplitContainer1.Panel1.AutoScrollMinSize = New System.Drawing.Size(200, 200)
+        Me.SplitContainer1.Panel1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.SplitContainer1.Panel1.Controls.Add(Me.PictureBox1)
         '
         'SplitContainer1.Panel2

@@ -53,7 +53,7 @@ Public Class Form1
     ''' </summary>
     ''' <param name="sender">The source of the event.</param>
     ''' <param name="e">The <see cref="EventArgs" /> instance containing the event data.</param>
-    Private Sub 画像を閉じるCToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 画像を閉じるCToolStripMenuItem.Click
+    Private Sub 画像を閉じるCToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 画像を閉じるCToolStripMenuItem.Click, 画像を閉じるXToolStripMenuItem.Click
         PictureBox1.ImageLocation = ""
         FileNameToolStripStatusLabel.Text = ""
     End Sub
@@ -62,7 +62,7 @@ Public Class Form1
     ''' </summary>
     ''' <param name="sender">The source of the event.</param>
     ''' <param name="e">The <see cref="EventArgs" /> instance containing the event data.</param>
-    Private Sub 画像を開くOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 画像を開くOToolStripMenuItem.Click
+    Private Sub 画像を開くOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 画像を開くOToolStripMenuItem.Click, 画像を開くOToolStripMenuItem1.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             PictureBox1.ImageLocation = OpenFileDialog1.FileName
             FileNameToolStripStatusLabel.Text = OpenFileDialog1.FileName

@@ -52,6 +52,15 @@ Public Class OpenCloseTests
     End Sub
 
     <Fact>
+    Sub PictureAreaContextMenuOpensAndCloses()
+        Assert.Same(form.ContextMenuStrip1, form.SplitContainer1.Panel1.ContextMenuStrip)
+        Open(AddressOf form.画像を開くOToolStripMenuItem1.PerformClick)
+        AssertShown()
+        form.画像を閉じるXToolStripMenuItem.PerformClick()
+        AssertCleared()
+    End Sub
+
+    <Fact>
     Sub CancelKeepsPictureAndLabel()
         Open(AddressOf form.画像を開くOToolStripMenuItem.PerformClick)
         Open(AddressOf form.ImageOpenButton.PerformClick, accept:=False)
