@@ -30,34 +30,29 @@ Public Class OpenCloseTests
         Assert.Equal(picture, form.FileNameToolStripStatusLabel.Text)
     End Sub
 
-    Sub AssertCleared()
+    ''' <summary>Opens the test's picture through open, then closes it through close.</summary>
+    Sub OpenThenClose(open As Action, close As Action)
+        Me.Open(open)
+        AssertShown()
+        close()
         Assert.Null(form.PictureBox1.Image)
         Assert.Equal("", form.FileNameToolStripStatusLabel.Text)
     End Sub
 
     <Fact>
     Sub ButtonOpensAndCloses()
-        Open(AddressOf form.ImageOpenButton.PerformClick)
-        AssertShown()
-        form.ImageCloseButton.PerformClick()
-        AssertCleared()
+        OpenThenClose(AddressOf form.ImageOpenButton.PerformClick, AddressOf form.ImageCloseButton.PerformClick)
     End Sub
 
     <Fact>
     Sub MenuOpensAndCloses()
-        Open(AddressOf form.画像を開くOToolStripMenuItem.PerformClick)
-        AssertShown()
-        form.画像を閉じるCToolStripMenuItem.PerformClick()
-        AssertCleared()
+        OpenThenClose(AddressOf form.画像を開くOToolStripMenuItem.PerformClick, AddressOf form.画像を閉じるCToolStripMenuItem.PerformClick)
     End Sub
 
     <Fact>
     Sub PictureAreaContextMenuOpensAndCloses()
         Assert.Same(form.ContextMenuStrip1, form.SplitContainer1.Panel1.ContextMenuStrip)
-        Open(AddressOf form.画像を開くOToolStripMenuItem1.PerformClick)
-        AssertShown()
-        form.画像を閉じるXToolStripMenuItem.PerformClick()
-        AssertCleared()
+        OpenThenClose(AddressOf form.画像を開くOToolStripMenuItem1.PerformClick, AddressOf form.画像を閉じるXToolStripMenuItem.PerformClick)
     End Sub
 
     <Fact>
