@@ -19,10 +19,10 @@ Public Class OpenCloseTests
         File.Delete(picture)
     End Sub
 
-    ''' <summary>Chooses the test's picture in the dialog that open raises, or cancels it.</summary>
-    Sub Open(open As Action, Optional accept As Boolean = True)
+    ''' <summary>Chooses the test's picture in the dialog that openAction raises, or cancels it.</summary>
+    Sub Open(openAction As Action, Optional accept As Boolean = True)
         form.OpenFileDialog1.FileName = picture
-        Assert.NotNull(Answer(form, accept, open))
+        Assert.NotNull(Answer(form, accept, openAction))
     End Sub
 
     Sub AssertShown()
@@ -30,11 +30,11 @@ Public Class OpenCloseTests
         Assert.Equal(picture, form.FileNameToolStripStatusLabel.Text)
     End Sub
 
-    ''' <summary>Opens the test's picture through open, then closes it through close.</summary>
-    Sub OpenThenClose(open As Action, close As Action)
-        Me.Open(open)
+    ''' <summary>Opens the test's picture through openAction, then closes it through closeAction.</summary>
+    Sub OpenThenClose(openAction As Action, closeAction As Action)
+        Open(openAction)
         AssertShown()
-        close()
+        closeAction()
         Assert.Null(form.PictureBox1.Image)
         Assert.Equal("", form.FileNameToolStripStatusLabel.Text)
     End Sub
